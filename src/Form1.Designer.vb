@@ -252,8 +252,8 @@ Partial Class Form1
     '
     'MfrCombo
     '
-    Me.MfrCombo.DataSource = Me.ProductDataSet
-    Me.MfrCombo.DisplayMember = "Table.MFR_ID"
+    Me.MfrCombo.DataSource = Me.ProductDataSet.Tables("Table")
+    Me.MfrCombo.DisplayMember = "MFR_ID"
     Me.MfrCombo.Location = New System.Drawing.Point(96, 16)
     Me.MfrCombo.Name = "MfrCombo"
     Me.MfrCombo.Size = New System.Drawing.Size(104, 21)

@@ -25,6 +25,10 @@ Public Class Form1
 
     OleDbConnection1.Open()
 
+    ' Under Mono a grid on a tab page not shown yet shows only the first row of a fill unless its
+    ' handle exists before it; reading Handle creates the handle.
+    Dim gridHandles() As IntPtr = {Me.ProductGrid.Handle, Me.OrdersGrid.Handle}
+
     Me.ProductAdapter.Fill(Me.ProductDataSet)
     ' Set after the product fill, because the manufacturer combo takes its text from that data.
     Me.ProductLookupAdapter.SelectCommand.Parameters.Item(0).Value = Me.MfrCombo.Text
