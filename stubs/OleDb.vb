@@ -2,7 +2,7 @@
 ' local server that Form1's connection string names: only the members that AEP Tester calls,
 ' compiled into the program so that they win over System.Data's. The work goes to SQLite through
 ' Mono.Data.Sqlite; Data Source names the dictionary file, which must exist. `?` parameters are
-' bound in order.
+' bound in order, and "execute procedure MyProcedure(...)" runs the stand-in in MyProcedure.vb.
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -55,6 +55,9 @@ Namespace Global.System.Data.OleDb
 
         Friend Function ToSqlite() As SqliteCommand
             Dim values = Parameters.Select(Function(parameter) parameter.Value).ToArray()
+            If CommandText.StartsWith("execute procedure MyProcedure", StringComparison.OrdinalIgnoreCase) Then
+                Return Global.aep_tester.MyProcedure.Execute(Connection, values(0), values(1), values(2))
+            End If
             Return Connection.Command(CommandText, values)
         End Function
     End Class

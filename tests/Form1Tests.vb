@@ -66,6 +66,38 @@ Public Class Form1Tests
         Assert.Equal({"A10", "A20"}, Items(Form.ProductCombo))
     End Sub
 
+    <Fact>
+    Public Sub ExecProcedureShowsTheNewOrderAndItsCost()
+        Start(DictionaryPath)
+        Form.MfrCombo.SelectedIndex = 3
+        Form.btnExec.PerformClick()
+        Assert.Equal("3", Form.NewOrderLabel.Text)
+        Assert.Equal("535", Form.CostLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExecProcedureErrorClearsTheLabelsAndSaysWhy()
+        Start(DictionaryPath)
+        Form.btnExec.PerformClick()
+        Form.QuantityEdit.Text = "0"
+        Dim message = Answered(Of MessageBox)(Sub() Form.btnExec.PerformClick())
+        Assert.Equal("", Form.NewOrderLabel.Text)
+        Assert.Equal("", Form.CostLabel.Text)
+        Assert.StartsWith("The AEP returned an error: ", message)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshShowsTheNewOrderAndTheLowerStock()
+        Start(DictionaryPath)
+        Form.MfrCombo.SelectedIndex = 3
+        Form.btnExec.PerformClick()
+        Form.btnRefresh.PerformClick()
+        Dim orders = Form.OrdersDataSet.Tables("Table")
+        Assert.Equal(3, orders.Rows.Count)
+        Assert.Equal(5, CInt(orders.Select("order_num = 3")(0)("qty")))
+        Assert.Equal(20, CInt(Form.ProductDataSet.Tables("Table").Select("product_id = 'A10'")(0)("qty_on_hand")))
+    End Sub
+
     Private Sub Start(ByVal path As String)
         Form = New Form1()
         Answered(Of Form2)(Sub() Form.Show(), path)
