@@ -80,7 +80,7 @@ Public Class Form1Tests
         Start(DictionaryPath)
         Form.btnExec.PerformClick()
         Form.QuantityEdit.Text = "0"
-        Dim message = Answered(Of MessageBox)(Sub() Form.btnExec.PerformClick())
+        Dim message = Answered(Sub() Form.btnExec.PerformClick())
         Assert.Equal("", Form.NewOrderLabel.Text)
         Assert.Equal("", Form.CostLabel.Text)
         Assert.StartsWith("The AEP returned an error: ", message)
@@ -100,12 +100,12 @@ Public Class Form1Tests
 
     Private Sub Start(ByVal path As String)
         Form = New Form1()
-        Answered(Of Form2)(Sub() Form.Show(), path)
+        Answered(Sub() Form.Show(), path)
     End Sub
 
     ' Runs action while a timer answers the dialog that it opens: Form2 gets path and OK, a message
     ' box is closed and its text returned.
-    Private Function Answered(Of Dialog)(ByVal action As Action, Optional ByVal path As String = Nothing) As String
+    Private Function Answered(ByVal action As Action, Optional ByVal path As String = Nothing) As String
         Dim message As String = Nothing
         Dim answer As New Timer With {.Interval = 50}
         AddHandler answer.Tick, Sub()
